@@ -57,6 +57,7 @@ Public Class frmMain
             n += rNDnUMaDD
             q &= ChrW(n)
         Next i
+        rng.Dispose()
 
         txtPass.Text = q
     End Sub
