@@ -45,7 +45,7 @@ Public Class frmMain
     ''' Each character is ChrW(offset + value mod count), which gives count consecutive codes. For
     ''' 94 and 33 that is 33 to 126, the printable ASCII range.
     ''' </summary>
-    Private Sub MakePass(ByVal rNDnUM As Integer, ByVal rNDnUMaDD As Integer)
+    Private Sub MakePass(ByVal count As Integer, ByVal offset As Integer)
         Dim n, i As Integer
         Dim q As String = ""
         Dim rng As RandomNumberGenerator = RandomNumberGenerator.Create()
@@ -53,8 +53,8 @@ Public Class frmMain
         ' NumUpDown.Minimum is 6, so the password is never empty.
         For i = 1 To NumUpDown.Value
             rng.GetBytes(buf)
-            n = CInt(BitConverter.ToUInt32(buf, 0) Mod CUInt(rNDnUM))
-            n += rNDnUMaDD
+            n = CInt(BitConverter.ToUInt32(buf, 0) Mod CUInt(count))
+            n += offset
             q &= ChrW(n)
         Next i
         rng.Dispose()
