@@ -47,7 +47,7 @@ Public Class frmMain
     ''' </summary>
     Private Sub MakePass(ByVal count As Integer, ByVal offset As Integer)
         Dim n, i As Integer
-        Dim q As String = ""
+        Dim pass As String = ""
         Dim rng As RandomNumberGenerator = RandomNumberGenerator.Create()
         Dim buf(3) As Byte
         ' NumUpDown.Minimum is 6, so the password is never empty.
@@ -55,11 +55,11 @@ Public Class frmMain
             rng.GetBytes(buf)
             n = CInt(BitConverter.ToUInt32(buf, 0) Mod CUInt(count))
             n += offset
-            q &= ChrW(n)
+            pass &= ChrW(n)
         Next i
         rng.Dispose()
 
-        txtPass.Text = q
+        txtPass.Text = pass
     End Sub
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
